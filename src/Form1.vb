@@ -93,7 +93,6 @@ Public Class Form1
         Ve = V * (rho_ratio ^ 0.5)
         ' Per metre; Output_English divides by 3.2808399 to give per foot.
         Re = V / kvis
-        Reynolds_number.Text = FormatNumber(Re, 0)
     End Sub
     Public Sub Output_SI()
         Altitude.Text = FormatNumber(h, -1)
