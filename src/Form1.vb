@@ -61,14 +61,14 @@ Public Class Form1
         gama = 1.405
         T0 = Toff + 288.15
         If h < 11000.0 Then
-            T = T0 - 0.00655 * h
+            T = T0 - 0.0065 * h
         Else
             ' Above 11000 m the temperature is fixed at 216.7 K, and Toff has no effect.
             T = 216.7
         End If
         If h < 11000.0 Then
-            ' Exponent g/R/0.00655 ≈ 5.216.
-            P = 101325 * (1 - (0.00655 * h / T0)) ^ (g / R / 0.00655)
+            ' Exponent g/R/0.0065 ≈ 5.256.
+            P = 101325 * (1 - (0.0065 * h / T0)) ^ (g / R / 0.0065)
         Else
             ' Scale height R*216.7/g ≈ 6343 m, so pressure falls by a factor e every 6343 m above
             ' 11000 m.

@@ -55,10 +55,10 @@ Public Class Form1Tests
         Using form = Open()
             CType(form.Controls("RadioButton1"), RadioButton).PerformClick()
             Compute(form, "30000", "0", "820.21")
-            Assert.Equal("410.86", Shown(form, "Temperature"))
-            Assert.Equal("627.70", Shown(form, "Pressure"))
-            Assert.Equal("0.8240", Shown(form, "Mach_number"))
-            Assert.Equal("2,354,206", Shown(form, "Reynolds_number"))
+            Assert.Equal("411.69", Shown(form, "Temperature"))
+            Assert.Equal("628.43", Shown(form, "Pressure"))
+            Assert.Equal("0.8231", Shown(form, "Mach_number"))
+            Assert.Equal("2,348,364", Shown(form, "Reynolds_number"))
             Assert.Equal("lb/ft" & ChrW(178), Shown(form, "Pressure_unit"))
         End Using
     End Sub
@@ -105,18 +105,19 @@ Public Class Form1Tests
             Compute(form, typed, "0", "820.21")
             Assert.Contains("Please insert numbers only", message)
             ' The English outputs stay as they were.
-            Assert.Equal("2,354,206", Shown(form, "Reynolds_number"))
+            Assert.Equal("2,348,364", Shown(form, "Reynolds_number"))
             Compute(form, "30000", "0", "820.21")
-            Assert.Equal("410.86", Shown(form, "Temperature"))
+            Assert.Equal("411.69", Shown(form, "Temperature"))
         End Using
     End Sub
 
     <Theory>
-    <InlineData("10999", "221.11", "23,272.74")>
-    <InlineData("11000", "216.70", "22,632.00")>
-    Public Sub Temperature_and_pressure_change_law_at_11000_m(altitude As String, temperature As String, pressure As String)
+    <InlineData("10999", "5", "221.66", "23,313.29")>
+    <InlineData("10999", "0", "216.66", "22,635.62")>
+    <InlineData("11000", "5", "216.70", "22,632.00")>
+    Public Sub Temperature_and_pressure_change_law_at_11000_m(altitude As String, offset As String, temperature As String, pressure As String)
         Using form = Open()
-            Compute(form, altitude, "5", "0")
+            Compute(form, altitude, offset, "0")
             Assert.Equal(temperature, Shown(form, "Temperature"))
             Assert.Equal(pressure, Shown(form, "Pressure"))
         End Using
